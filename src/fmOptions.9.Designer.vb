@@ -1,0 +1,4 @@
+Partial Class fmOptions
+    Inherits System.Windows.Forms.Form
+
+End Class
