@@ -2,7 +2,7 @@ Imports System.IO.File
 Imports System.Deployment.Application
 Imports System.Security
 
-Partial Public Class Form1
+Partial Public Class main
     Inherits System.Windows.Forms.Form
     Private txtFirst As String
     Private txtSecond As String
@@ -67,7 +67,7 @@ Partial Public Class Form1
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     'Subroutines and Functions
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If System.IO.File.Exists(My.Settings.opt1) = True Then
+        If System.IO.File.Exists(My.Settings.orig_members_file) = True Then
             isMD = True
             isLMS = False
             isRAF = False
@@ -341,6 +341,21 @@ Partial Public Class Form1
                 End If
             End If
         Next
+    End Sub
+    ''' <summary>
+    ''' Disables the draw and Options buttons while a draw runs, so no second draw starts mid-draw.
+    ''' </summary>
+    Private Sub buttons_Off()
+        Button1.Enabled = False
+        Button2.Enabled = False
+        Button3.Enabled = False
+        Button4.Enabled = False
+    End Sub
+    Private Sub buttons_On()
+        Button1.Enabled = True
+        Button2.Enabled = True
+        Button3.Enabled = True
+        Button4.Enabled = True
     End Sub
     Private Sub HideControl(ByVal container As Control)
         For Each ctrl As Control In container.Controls

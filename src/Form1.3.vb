@@ -1,9 +1,9 @@
 Imports System.IO
 
-Partial Public Class Form1
+Partial Public Class main
     Inherits System.Windows.Forms.Form
 
-    Private txtAdvert As String
+    Friend txtAdvert As String
     Private lenAdvert As Integer
     Private startAdvert As Integer
 
@@ -365,11 +365,11 @@ Partial Public Class Form1
     ''' Load setup. Picks the background, advert text and pictures, then offers to resume an
     ''' interrupted last-man-standing draw.
     ''' </summary>
-    Private Sub fmOpen(sender As Object, e As EventArgs)
+    Private Sub fmOpen(sender As Object, e As EventArgs) Handles MyBase.Load
         '10 June 2013
         'File check back ground
-        If File.Exists(My.Settings.opt25) Then
-            Me.BackgroundImage = Image.FromFile(My.Settings.opt25)
+        If File.Exists(My.Settings.back_image) Then
+            Me.BackgroundImage = Image.FromFile(My.Settings.back_image)
         Else
             Me.BackgroundImage = My.Resources.background
         End If
@@ -377,24 +377,24 @@ Partial Public Class Form1
         ' Only when REGKEY is set are the advert file and picture files used. Otherwise built-in
         ' pictures and a fixed banner are shown.
         If (My.Settings.REGKEY) Then
-            If File.Exists(My.Settings.opt28) Then
+            If File.Exists(My.Settings.advert_file) Then
                 ' If the file is missing, txtAdvert keeps what it held before and only the fixed
                 ' suffix is appended.
-                txtAdvert = My.Computer.FileSystem.ReadAllText(My.Settings.opt28)
+                txtAdvert = My.Computer.FileSystem.ReadAllText(My.Settings.advert_file)
             End If
             txtAdvert = txtAdvert & " .... to get a copy of CLUB RAFFLE visit www.raffle-software.example ...."
-            If File.Exists(My.Settings.opt27) Then
-                PictureBox2.ImageLocation = My.Settings.opt27
+            If File.Exists(My.Settings.card_image) Then
+                PictureBox2.ImageLocation = My.Settings.card_image
             Else
                 PictureBox2.Image = My.Resources.Generic_Card
             End If
-            If File.Exists(My.Settings.opt29) Then
-                PictureBox3.ImageLocation = My.Settings.opt29
+            If File.Exists(My.Settings.sponsor_image) Then
+                PictureBox3.ImageLocation = My.Settings.sponsor_image
             Else
                 PictureBox3.Image = My.Resources.Generic_Sponsor
             End If
-            If File.Exists(My.Settings.opt30) Then
-                PictureBox1.ImageLocation = My.Settings.opt30
+            If File.Exists(My.Settings.bus_card1) Then
+                PictureBox1.ImageLocation = My.Settings.bus_card1
             Else
                 PictureBox1.Image = My.Resources.Generic_Card
             End If
@@ -405,7 +405,7 @@ Partial Public Class Form1
             PictureBox3.Image = My.Resources.Generic_Sponsor
         End If
 
-        My.Settings.advert = txtAdvert
+        My.Settings.advert_text = txtAdvert
         ' lenAdvert is taken once here, so changing txtAdvert later needs lenAdvert updated too.
         ' startAdvert 1 is the first character position in VB's 1-based string functions.
         lenAdvert = Len(txtAdvert)
@@ -423,6 +423,15 @@ Partial Public Class Form1
         ' Saving here keeps recover False after a No, so the prompt does not return at the next
         ' start. The advert text is saved as well.
         My.Settings.Save()
+    End Sub
+
+    ''' <summary>
+    ''' Reads the advert file into the banner and restarts it at its first character.
+    ''' </summary>
+    Friend Sub readAdvert()
+        txtAdvert = My.Computer.FileSystem.ReadAllText(My.Settings.advert_file)
+        lenAdvert = Len(txtAdvert)
+        startAdvert = 1
     End Sub
 
     ''' <summary>
@@ -453,8 +462,8 @@ Partial Public Class Form1
                     ' After the last place the sponsor picture goes back into PictureBox3,
                     ' replacing the final name frame. The file is used when present, otherwise the
                     ' built-in picture.
-                    If File.Exists(My.Settings.opt29) Then
-                        PictureBox3.ImageLocation = My.Settings.opt29
+                    If File.Exists(My.Settings.sponsor_image) Then
+                        PictureBox3.ImageLocation = My.Settings.sponsor_image
                     Else
                         PictureBox3.Image = My.Resources.Generic_Sponsor
                     End If
@@ -472,8 +481,8 @@ Partial Public Class Form1
                     Timer2.Enabled = True
                 ElseIf seqDraw = 1 Then
                     Label11.Visible = True
-                    If File.Exists(My.Settings.opt29) Then
-                        PictureBox3.ImageLocation = My.Settings.opt29
+                    If File.Exists(My.Settings.sponsor_image) Then
+                        PictureBox3.ImageLocation = My.Settings.sponsor_image
                     Else
                         PictureBox3.Image = My.Resources.Generic_Sponsor
                     End If
@@ -488,8 +497,8 @@ Partial Public Class Form1
                     Timer2.Enabled = True
                 ElseIf seqDraw = 1 Then
                     Label10.Visible = True
-                    If File.Exists(My.Settings.opt29) Then
-                        PictureBox3.ImageLocation = My.Settings.opt29
+                    If File.Exists(My.Settings.sponsor_image) Then
+                        PictureBox3.ImageLocation = My.Settings.sponsor_image
                     Else
                         PictureBox3.Image = My.Resources.Generic_Sponsor
                     End If
@@ -501,8 +510,8 @@ Partial Public Class Form1
                     Timer2.Enabled = True
                 ElseIf seqDraw = 1 Then
                     Label9.Visible = True
-                    If File.Exists(My.Settings.opt29) Then
-                        PictureBox3.ImageLocation = My.Settings.opt29
+                    If File.Exists(My.Settings.sponsor_image) Then
+                        PictureBox3.ImageLocation = My.Settings.sponsor_image
                     Else
                         PictureBox3.Image = My.Resources.Generic_Sponsor
                     End If
@@ -511,8 +520,8 @@ Partial Public Class Form1
             ElseIf (xPrizes = 1) Then
                 If (seqDraw = 1) Then
                     Label8.Visible = True
-                    If File.Exists(My.Settings.opt29) Then
-                        PictureBox3.ImageLocation = My.Settings.opt29
+                    If File.Exists(My.Settings.sponsor_image) Then
+                        PictureBox3.ImageLocation = My.Settings.sponsor_image
                     Else
                         PictureBox3.Image = My.Resources.Generic_Sponsor
                     End If
@@ -535,8 +544,8 @@ Partial Public Class Form1
                 Timer2.Enabled = True
             ElseIf seqDraw = 1 Then
                 Label8.Visible = True
-                If File.Exists(My.Settings.opt29) Then
-                    PictureBox3.ImageLocation = My.Settings.opt29
+                If File.Exists(My.Settings.sponsor_image) Then
+                    PictureBox3.ImageLocation = My.Settings.sponsor_image
                 Else
                     PictureBox3.Image = My.Resources.Generic_Sponsor
                 End If
@@ -552,57 +561,57 @@ Partial Public Class Form1
     ''' Copies settings into fields and counts the enabled prizes.
     ''' </summary>
     Private Sub readOptions()
-        opt1 = My.Settings.opt1
-        opt2 = My.Settings.opt2
-        opt3 = My.Settings.opt3
-        opt4 = My.Settings.opt4
-        opt5 = My.Settings.opt5
-        opt6 = My.Settings.opt6
-        val7 = My.Settings.val7
-        opt8 = My.Settings.opt8
-        val9 = My.Settings.val9
-        val10 = My.Settings.val10
-        val11 = My.Settings.val11
-        val12 = My.Settings.val12
+        opt1 = My.Settings.orig_members_file
+        opt2 = My.Settings.orig_first_prize
+        opt3 = My.Settings.orig_second_prize
+        opt4 = My.Settings.orig_third_prize
+        opt5 = My.Settings.orig_fourth_prize
+        opt6 = My.Settings.orig_fifth_prize
+        val7 = My.Settings.out_of_bounds
+        opt8 = My.Settings.rd_pre_1
+        val9 = My.Settings.rd_start_1
+        val10 = My.Settings.rd_last_1
+        val11 = My.Settings.lms_last
+        val12 = My.Settings.lms_start
 
 
-        opt13 = My.Settings.opt13
-        opt19 = My.Settings.opt19
+        opt13 = My.Settings.lms_prefix
+        opt19 = My.Settings.orig_theme
 
-        val20 = My.Settings.val20
-        val21 = My.Settings.val21
+        val20 = My.Settings.lms_draws
+        val21 = My.Settings.countdown
 
         ' Each of opt14 to opt18 that is off lowers seqDraw by one, so seqDraw must hold 5 on
         ' entry. With opt15 and opt18 off, 5 - 2 = 3 prizes. Only the count matters: the labels
         ' used always start at Label8.
-        flg1 = My.Settings.opt14
+        flg1 = My.Settings.orig_draw_first
         If Not flg1 Then
             seqDraw -= 1
         End If
 
-        flg2 = My.Settings.opt15
+        flg2 = My.Settings.orig_draw_second
         If Not flg2 Then
             seqDraw -= 1
         End If
 
-        flg3 = My.Settings.opt16
+        flg3 = My.Settings.orig_draw_third
         If Not flg3 Then
             seqDraw -= 1
         End If
 
-        flg4 = My.Settings.opt17
+        flg4 = My.Settings.orig_draw_fourth
         If Not flg4 Then
             seqDraw -= 1
         End If
 
-        flg5 = My.Settings.opt18
+        flg5 = My.Settings.orig_draw_fifth
         If Not flg5 Then
             seqDraw -= 1
         End If
 
-        flg6 = My.Settings.opt22
-        flg7 = My.Settings.opt23
-        flg8 = My.Settings.opt24
+        flg6 = My.Settings.verbal_countdown
+        flg7 = My.Settings.verbal_winners
+        flg8 = My.Settings.verbal_sounds
 
         Label13.Text = opt2
         Label14.Text = opt3

@@ -1,6 +1,6 @@
 Imports System.IO
 
-Partial Public Class Form1
+Partial Public Class main
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents Timer6 As System.Windows.Forms.Timer
@@ -182,8 +182,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Timer6_Tick(sender As System.Object, e As System.EventArgs)
-        If File.Exists(My.Settings.opt29) Then
-            PictureBox3.ImageLocation = My.Settings.opt29
+        If File.Exists(My.Settings.sponsor_image) Then
+            PictureBox3.ImageLocation = My.Settings.sponsor_image
         Else
             PictureBox3.Image = My.Resources.Generic_Sponsor
         End If

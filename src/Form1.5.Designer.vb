@@ -1,4 +1,4 @@
-Partial Class Form1
+Partial Class main
     Inherits System.Windows.Forms.Form
 
     'NOTE: The following procedure is required by the Windows Form Designer

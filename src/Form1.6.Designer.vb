@@ -1,4 +1,4 @@
-Partial Class Form1
+Partial Class main
     Inherits System.Windows.Forms.Form
 
     'NOTE: The following procedure is required by the Windows Form Designer
@@ -6,7 +6,7 @@ Partial Class Form1
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart7()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(main))
         Label354.ForeColor = System.Drawing.Color.White
         Label354.Location = New System.Drawing.Point(160, 484)
         Label354.Margin = New System.Windows.Forms.Padding(0)

@@ -1,4 +1,4 @@
-Partial Public Class Form1
+Partial Public Class main
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>

@@ -2,6 +2,7 @@ Imports System.Drawing.Drawing2D
 
 Public Class dimScreen
     Inherits System.Windows.Forms.Form
+    Private Startx As Single
 
     Private Sub fmOpen(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim p As Point
@@ -40,7 +41,7 @@ Public Class dimScreen
         sb = New SolidBrush(c)
         PictureBox1.BackColor = Color.FromName(My.Settings.back_colour)
         g.SmoothingMode = Drawing2D.SmoothingMode.HighQuality
-        ss = g.MeasureString(txtAdvert + My.Settings.win_1 + " " + My.Settings.win_2,
+        ss = g.MeasureString(main.txtAdvert + My.Settings.win_1 + " " + My.Settings.win_2,
                              New Font("Arial", 32))
         ' Wrap only once the whole text has passed the left edge; a 500-pixel string restarts at
         ' the right when Startx falls below -500.
@@ -49,7 +50,7 @@ Public Class dimScreen
         Else : Startx = Startx - 3
         End If
 
-        g.DrawString(txtAdvert + My.Settings.win_1 + " " + My.Settings.win_2,
+        g.DrawString(main.txtAdvert + My.Settings.win_1 + " " + My.Settings.win_2,
                      New Font("Arial", 32), sb, New PointF(Startx, 0))
     End Sub
 

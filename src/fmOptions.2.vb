@@ -474,14 +474,14 @@ Partial Public Class fmOptions
             My.Settings.advert_off = CheckBox87.Checked
             My.Settings.show_win = CheckBox88.Checked
 
-            ' The advert picture and Timer9 are switched together, so the advert is either fully
+            ' The advert banner and its timer are switched together, so the advert is either fully
             ' shown or fully hidden.
             If My.Settings.advert_off Then
-                main.PictureBox10.Visible = False
-                main.Timer9.Enabled = False
+                main.Label1.Visible = False
+                main.Timer1.Enabled = False
             Else
-                main.PictureBox10.Visible = True
-                main.Timer9.Enabled = True
+                main.Label1.Visible = True
+                main.Timer1.Enabled = True
             End If
 
             ' When the advert file is missing, the banner is set to two spaces instead of being

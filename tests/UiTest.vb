@@ -1,0 +1,68 @@
+Imports System.IO
+Imports System.Threading
+
+''' <summary>
+''' Base of the tests that drive the program's windows. The user's saved settings are kept out of
+''' reach: My.Settings is pointed at a fresh folder before the program first reads it.
+''' </summary>
+Public MustInherit Class UiTest
+    Implements IDisposable
+
+    Protected Shared ReadOnly Work As String = Path.Combine(Path.GetTempPath(), "raffle-tests-" & Process.GetCurrentProcess().Id)
+
+    Shared Sub New()
+        Directory.CreateDirectory(Work)
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(Work, "config"))
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", Path.Combine(Work, "data"))
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Directory.Delete(Work, True)
+    End Sub
+
+    ''' <summary>The message boxes answered by Answer, their texts in order.</summary>
+    Protected ReadOnly Said As New List(Of String)
+
+    Friend Shared ReadOnly Property Settings As Global.Raffle.My.MySettings
+        Get
+            Return Global.Raffle.My.MySettings.Default
+        End Get
+    End Property
+
+    ''' <summary>Runs the window's messages for ms milliseconds, or until done returns True.</summary>
+    Protected Shared Sub Pump(ms As Integer, Optional done As Func(Of Boolean) = Nothing)
+        Dim sw = Stopwatch.StartNew()
+        Do While sw.ElapsedMilliseconds < ms
+            Application.DoEvents()
+            If done IsNot Nothing AndAlso done() Then Exit Do
+            Thread.Sleep(5)
+        Loop
+    End Sub
+
+    ''' <summary>Answers every message box that opens from now on by clicking the button named.</summary>
+    Protected Sub Answer(button As String)
+        Dim t As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If f.GetType().Name <> "MessageBoxForm" Then Continue For
+                                   Said.Add(String.Join(" ", AllControls(f).Select(Function(c) c.Text)) & " " & f.Text)
+                                   Dim b = AllControls(f).OfType(Of Button).First(Function(x) x.Text.Replace("&", "") = button)
+                                   b.PerformClick()
+                               Next
+                           End Sub
+        t.Start()
+        answerers.Add(t)
+    End Sub
+
+    Private ReadOnly answerers As New List(Of Windows.Forms.Timer)
+
+    Protected Shared Function AllControls(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(AllControls(x)))
+    End Function
+
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        For Each t In answerers
+            t.Dispose()
+        Next
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+    End Sub
+End Class
