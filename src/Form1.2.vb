@@ -66,7 +66,7 @@ Partial Public Class main
     Friend WithEvents Button5 As System.Windows.Forms.Button
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     'Subroutines and Functions
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If System.IO.File.Exists(My.Settings.orig_members_file) = True Then
             isMD = True
             isLMS = False
@@ -208,7 +208,7 @@ Partial Public Class main
             MsgBox("I’m sorry you have not provided a valid list of members to select from. Please set this file in OPTIONS prior to making this selection.", MsgBoxStyle.OkOnly, "ERROR")
         End If
     End Sub
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         isMD = False
         isLMS = True
         isRAF = False
@@ -236,6 +236,7 @@ Partial Public Class main
         Dim updated_numbers(lastnum) As Object
         ReDim rlms(lastnum)
         If My.Settings.recover = True Then
+            recover_string = Split(My.Settings.recover_rlms, ";")
             For n = 0 To lastnum
                 rlms(n) = recover_string(n)
             Next
@@ -377,6 +378,7 @@ Partial Public Class main
                 .Speak("Error", 1)
             End With
         End If
+        buttons_On()
         MsgBox("I’m sorry you have not provided sufficient numbers for me to choose from. Check your Option settings.", MsgBoxStyle.OkOnly, "ERROR")
     End Sub
     Private Sub setupScreen(ByVal x As Integer)
@@ -431,7 +433,7 @@ Partial Public Class main
         End If
         TableLayoutPanel2.Visible = True
     End Sub
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         isMD = False
         isLMS = False
         isRAF = True
@@ -502,10 +504,10 @@ Partial Public Class main
         ' No timer is started when the retries ran out, so the error result is never revealed.
         If seqError < 500 Then Timer3.Enabled = True
     End Sub
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         fmOptions.Show()
     End Sub
-    Private Sub subClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub subClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SubClose.Click
         ' Clearing the flag here means a confirmed exit discards any resumable draw.
         If MsgBox("Are You Sure ?", MsgBoxStyle.OkCancel, "Exit") = vbOK Then
             My.Settings.recover = False
@@ -513,7 +515,7 @@ Partial Public Class main
             Me.Close()
         End If
     End Sub
-    Private Sub About_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub About_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles About.Click
         AboutBox1.Show()
     End Sub
 End Class

@@ -62,7 +62,7 @@ Partial Public Class main
     Friend WithEvents Timer4 As System.Windows.Forms.Timer
     Friend WithEvents Timer5 As System.Windows.Forms.Timer
 
-    Private Sub Timer2_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
 
         Dim gr As Graphics = CreateGraphics()
         ' Frames 1 to 21 replace newImage with a shared bitmap, so only frame 22 draws through
@@ -331,7 +331,7 @@ Partial Public Class main
     ''' Countdown before the animation. seqGolfer holds the number that is shown and spoken, drawn
     ''' in red over bmp22 in the shared img. Drawing bmp22 first clears the previous number.
     ''' </summary>
-    Private Sub Timer3_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer3_Tick(sender As Object, e As EventArgs) Handles Timer3.Tick
 
         format.Alignment = StringAlignment.Center
         format.LineAlignment = StringAlignment.Center
@@ -366,6 +366,35 @@ Partial Public Class main
     ''' interrupted last-man-standing draw.
     ''' </summary>
     Private Sub fmOpen(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' The golfer frames, the board and the drawing tools that the timers use.
+        bmp1 = My.Resources.golfer1
+        bmp2 = My.Resources.golfer2
+        bmp3 = My.Resources.golfer3
+        bmp4 = My.Resources.golfer4
+        bmp5 = My.Resources.golfer5
+        bmp6 = My.Resources.golfer6
+        bmp7 = My.Resources.golfer7
+        bmp8 = My.Resources.golfer8
+        bmp9 = My.Resources.golfer9
+        bmp10 = My.Resources.golfer10
+        bmp11 = My.Resources.golfer11
+        bmp12 = My.Resources.golfer12
+        bmp13 = My.Resources.golfer13
+        bmp14 = My.Resources.golfer14
+        bmp15 = My.Resources.golfer15
+        bmp16 = My.Resources.golfer16
+        bmp17 = My.Resources.golfer17
+        bmp18 = My.Resources.golfer18
+        bmp19 = My.Resources.golfer19
+        bmp20 = My.Resources.golfer20
+        bmp21 = My.Resources.golfer21
+        bmp22 = My.Resources.board
+        rect = New Rectangle(0, 0, bmp22.Width, bmp22.Height)
+        img = New Bitmap(rect.Width, rect.Height)
+        imagegraphics = Graphics.FromImage(img)
+        fnt = New Font("Arial", 100, FontStyle.Bold)
+        fnt2 = New Font("Arial", 36, FontStyle.Bold)
+        format = New StringFormat()
         '10 June 2013
         'File check back ground
         If File.Exists(My.Settings.back_image) Then
@@ -435,10 +464,20 @@ Partial Public Class main
     End Sub
 
     ''' <summary>
+    ''' Scrolls the advert through the banner one character a tick, from startAdvert, and starts it
+    ''' again after its last character.
+    ''' </summary>
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        Label1.Text = Mid(txtAdvert, startAdvert) & Mid(txtAdvert, 1, startAdvert - 1)
+        startAdvert += 1
+        If startAdvert > lenAdvert Then startAdvert = 1
+    End Sub
+
+    ''' <summary>
     ''' One-shot tick between reveals. It makes the label just announced visible, restarts Timer2
     ''' for the next place unless this was seqDraw 1, and then lowers seqDraw.
     ''' </summary>
-    Private Sub Timer4_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer4_Tick(sender As Object, e As EventArgs) Handles Timer4.Tick
 
         ' This choice depends only on My.Settings.reverse. Each seqDraw shows the same label that
         ' Timer2 draws for it in reverse order.
@@ -627,7 +666,7 @@ Partial Public Class main
     ''' <summary>
     ''' Starts or resumes the last-man-standing draw, driven by Timer5 every 300 ms.
     ''' </summary>
-    Private Sub Button5_Click(sender As Object, e As EventArgs)
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
 
         If (recoverLMS) Then
             ' A resumed draw starts one step before the saved recover_seqLMS. Clearing recoverLMS

@@ -8,7 +8,7 @@ Partial Public Class main
 
 #Region "Timers"
 
-    Private Sub Timer5_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub Timer5_Tick(sender As System.Object, e As System.EventArgs) Handles Timer5.Tick
 
         ' A fresh canvas the size of rect is kept only on frame 22, where the drawn number is
         ' painted onto it. Every other frame replaces it with a preloaded image.
@@ -140,7 +140,7 @@ Partial Public Class main
                 End If
 
             ElseIf seqStart = (seqEnd - 1) Then
-                If flg3 Then
+                If flg2 Then
                     Label9.Visible = True
                     msg = "second place goes to, , " & killOne
                 End If
@@ -181,7 +181,7 @@ Partial Public Class main
 
     End Sub
 
-    Private Sub Timer6_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub Timer6_Tick(sender As System.Object, e As System.EventArgs) Handles Timer6.Tick
         If File.Exists(My.Settings.sponsor_image) Then
             PictureBox3.ImageLocation = My.Settings.sponsor_image
         Else
@@ -196,11 +196,11 @@ Partial Public Class main
 
 #Region "LMS"
 
-    Private Sub Button6_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button6_Click(sender As System.Object, e As System.EventArgs) Handles Button6.Click
         fmHelp.Show()
     End Sub
 
-    Private Sub Button7_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button7_Click(sender As System.Object, e As System.EventArgs) Handles Button7.Click
         If TextBox1.Visible Then
             TextBox1.Visible = False
         Else
