@@ -6,7 +6,7 @@ Partial Public Class fmOptions
     ''' image and banner to the main draw screen, saves, and closes. Settings the code does not
     ''' touch keep their earlier values.
     ''' </summary>
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
 
         ' Any assignment that throws is skipped, and the next line still runs. For example, text
         ' that cannot convert to a typed setting leaves that setting unchanged while Save and

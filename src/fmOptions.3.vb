@@ -3,7 +3,7 @@ Partial Public Class fmOptions
     Inherits Form
 
     ' load data into options form
-    Private Sub fmOpen(sender As Object, e As EventArgs)
+    Private Sub fmOpen(sender As Object, e As EventArgs) Handles MyBase.Load
         ' If a setting fails to read or convert, that one assignment is skipped and loading goes
         ' on with the next line. The affected control keeps whatever value it held before.
         On Error Resume Next
@@ -342,7 +342,7 @@ Partial Public Class fmOptions
         TextBox31.Text = My.Settings.bus_card8
     End Sub
     ' open file dialogue to select MemberIds file
-    Private Sub fndFile(sender As Object, e As EventArgs)
+    Private Sub fndFile(sender As Object, e As EventArgs) Handles Button2.Click
         ' Any error in building or showing the dialog is skipped, which leaves TextBox1 unchanged.
         On Error Resume Next
         Dim dlg As New OpenFileDialog
@@ -357,7 +357,7 @@ Partial Public Class fmOptions
             TextBox1.Text = dlg.FileName
         End If
     End Sub
-    Private Sub TextBox7_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox7_TextChanged(sender As Object, e As EventArgs) Handles TextBox7.TextChanged
         On Error Resume Next
         ' An empty box is put back to "0". Setting Text from inside TextChanged raises this
         ' handler again, this time with "0", which lies in range, so the box turns white.

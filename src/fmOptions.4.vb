@@ -8,7 +8,7 @@ Partial Public Class fmOptions
     ''' Checks the TextBox12/TextBox11 pair. On Error Resume Next keeps a bad entry from raising an
     ''' error while the user is typing.
     ''' </summary>
-    Private Sub TextBox11_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox11_TextChanged(sender As Object, e As EventArgs) Handles TextBox11.TextChanged, TextBox12.TextChanged
 
         On Error Resume Next
 
@@ -37,7 +37,7 @@ Partial Public Class fmOptions
 
     End Sub
 
-    Private Sub TextBox10_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox10_TextChanged(sender As Object, e As EventArgs) Handles TextBox9.TextChanged, TextBox10.TextChanged
 
         On Error Resume Next
 
@@ -179,7 +179,7 @@ Partial Public Class fmOptions
 
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
 
         On Error Resume Next
 
@@ -194,7 +194,7 @@ Partial Public Class fmOptions
 
     End Sub
 
-    Private Sub Button6_Click(sender As Object, e As EventArgs)
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
 
         On Error Resume Next
 
@@ -210,7 +210,7 @@ Partial Public Class fmOptions
 
     End Sub
 
-    Private Sub Button8_Click(sender As Object, e As EventArgs)
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
 
         On Error Resume Next
 
@@ -226,7 +226,7 @@ Partial Public Class fmOptions
 
     End Sub
 
-    Private Sub Button10_Click(sender As Object, e As EventArgs)
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
 
         ' Here On Error Resume Next lets the remaining assignments, the Save and the Close still
         ' run if any single statement fails.
