@@ -581,7 +581,7 @@ Partial Public Class fmOptions
     ''' The prize tiers CheckBox1, 2, 3, 4, 5 and then 85 form a chain. A tier may be ticked only if
     ''' every lower tier is ticked. Clearing tier 1 therefore clears every tier above it.
     ''' </summary>
-    Private Sub first_check(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub first_check(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         ' Only the unchecked case matters here. Ticking tier 1 puts no demand on the tiers above
         ' it.
         If CheckBox1.Checked = False Then
@@ -619,7 +619,7 @@ Partial Public Class fmOptions
     ''' <summary>
     ''' Third automatic group, CheckBox74 to 78, using the same rule as CheckBox64 to 68.
     ''' </summary>
-    Private Sub auto_3_first_check(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub auto_3_first_check(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox74.CheckedChanged
         If CheckBox74.Checked = False Then
             CheckBox75.Checked = False
             CheckBox76.Checked = False
@@ -642,7 +642,7 @@ Partial Public Class fmOptions
     ''' Ticking tier 2 forces tier 1 on. Clearing tier 2 clears every tier above it. Ticking
     ''' therefore only pushes lower boxes on and clearing only pushes higher boxes off.
     ''' </summary>
-    Private Sub second_check(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub second_check(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
         If CheckBox2.Checked = True Then
             ' Setting Checked raises CheckedChanged only when the value actually changes. If tier
             ' 1 is already ticked, nothing fires. If it changes to True, its handler acts only on
@@ -677,7 +677,7 @@ Partial Public Class fmOptions
             CheckBox73.Checked = False
         End If
     End Sub
-    Private Sub auto_3_second_check(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub auto_3_second_check(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox75.CheckedChanged
         If CheckBox75.Checked = True Then
             CheckBox74.Checked = True
         Else
@@ -698,7 +698,7 @@ Partial Public Class fmOptions
     ''' <summary>
     ''' Ticking tier 3 forces both lower tiers on. Clearing it clears tier 4, tier 5 and CheckBox85.
     ''' </summary>
-    Private Sub third_check(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub third_check(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.CheckedChanged
         If CheckBox3.Checked = True Then
             ' The colons join statements on one line. The lower tiers are set in order from tier 1
             ' upward.
@@ -725,7 +725,7 @@ Partial Public Class fmOptions
             CheckBox73.Checked = False
         End If
     End Sub
-    Private Sub auto_3_third_check(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub auto_3_third_check(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox76.CheckedChanged
         If CheckBox76.Checked = True Then
             CheckBox74.Checked = True : CheckBox75.Checked = True
         Else
@@ -733,7 +733,7 @@ Partial Public Class fmOptions
             CheckBox78.Checked = False
         End If
     End Sub
-    Private Sub auto_4_third_check(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub auto_4_third_check(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox81.CheckedChanged
         If CheckBox81.Checked = True Then
             CheckBox79.Checked = True : CheckBox80.Checked = True
         Else
@@ -744,7 +744,7 @@ Partial Public Class fmOptions
     ''' <summary>
     ''' Ticking tier 4 forces tiers 1 to 3 on. Clearing it clears tier 5 and CheckBox85.
     ''' </summary>
-    Private Sub fourth_check(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub fourth_check(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.CheckedChanged
         If CheckBox4.Checked = True Then
             CheckBox1.Checked = True : CheckBox2.Checked = True : CheckBox3.Checked = True
         Else
@@ -766,14 +766,14 @@ Partial Public Class fmOptions
             CheckBox73.Checked = False
         End If
     End Sub
-    Private Sub auto_3_fourth_check(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub auto_3_fourth_check(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox77.CheckedChanged
         If CheckBox77.Checked = True Then
             CheckBox74.Checked = True : CheckBox75.Checked = True : CheckBox76.Checked = True
         Else
             CheckBox78.Checked = False
         End If
     End Sub
-    Private Sub auto_4_fourth_check(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub auto_4_fourth_check(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox82.CheckedChanged
         If CheckBox82.Checked = True Then
             CheckBox79.Checked = True : CheckBox80.Checked = True : CheckBox81.Checked = True
         Else
@@ -784,7 +784,7 @@ Partial Public Class fmOptions
     ''' Ticking tier 5 forces tiers 1 to 4 on. Clearing it clears only CheckBox85, the single tier
     ''' above it.
     ''' </summary>
-    Private Sub fifth_check(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub fifth_check(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox5.CheckedChanged
         If CheckBox5.Checked = True Then
             CheckBox1.Checked = True : CheckBox2.Checked = True : CheckBox3.Checked = True : CheckBox4.Checked = True
         Else
@@ -809,12 +809,12 @@ Partial Public Class fmOptions
             CheckBox69.Checked = True : CheckBox70.Checked = True : CheckBox71.Checked = True : CheckBox72.Checked = True
         End If
     End Sub
-    Private Sub auto_3_fifth_check(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub auto_3_fifth_check(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox78.CheckedChanged
         If CheckBox78.Checked = True Then
             CheckBox74.Checked = True : CheckBox75.Checked = True : CheckBox76.Checked = True : CheckBox77.Checked = True
         End If
     End Sub
-    Private Sub auto_4_fifth_check(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub auto_4_fifth_check(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox83.CheckedChanged
         If CheckBox83.Checked = True Then
             CheckBox79.Checked = True : CheckBox80.Checked = True : CheckBox81.Checked = True : CheckBox82.Checked = True
         End If
