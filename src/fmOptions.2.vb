@@ -519,4 +519,10 @@ Partial Public Class fmOptions
         Me.Close()
 
     End Sub
+
+    ' Cancel closes without saving, as in megaRaffle: its DialogResult alone closes nothing on a
+    ' window opened with Show().
+    Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
+        Me.Close()
+    End Sub
 End Class
