@@ -59,6 +59,11 @@ Partial Public Class fmOptions
 
     End Sub
 
+    ' The prize field size is not valid for the Off or XS panel width (see Label10).
+    Private Sub RadioWP_CheckedChanged(sender As Object, e As EventArgs) Handles RadioWP1.CheckedChanged, RadioWP2.CheckedChanged
+        TextBox83.Enabled = Not (RadioWP1.Checked Or RadioWP2.Checked)
+    End Sub
+
     ''' <summary>
     ''' One handler serves both boxes of the pair and recolours both together, so correcting either
     ''' box clears the red on both.
