@@ -819,6 +819,10 @@ Partial Public Class fmOptions
             CheckBox79.Checked = True : CheckBox80.Checked = True : CheckBox81.Checked = True : CheckBox82.Checked = True
         End If
     End Sub
+    ' Configure, beside Activate Mega Raffle, opens the window for prize places 6th to 50th.
+    Private Sub Button23_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button23.Click
+        megaRaffle.Show()
+    End Sub
     ''' <summary>
     ''' Lets the organiser pick a members list text file and puts its full path in TextBox63.
     ''' Button20 and Button22 do the same for TextBox64 and TextBox76.
