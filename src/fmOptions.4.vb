@@ -8,7 +8,7 @@ Partial Public Class fmOptions
     ''' Checks the TextBox12/TextBox11 pair. On Error Resume Next keeps a bad entry from raising an
     ''' error while the user is typing.
     ''' </summary>
-    Private Sub TextBox11_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox11_TextChanged(sender As Object, e As EventArgs) Handles TextBox11.TextChanged, TextBox12.TextChanged
 
         On Error Resume Next
 
@@ -37,7 +37,7 @@ Partial Public Class fmOptions
 
     End Sub
 
-    Private Sub TextBox10_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox10_TextChanged(sender As Object, e As EventArgs) Handles TextBox9.TextChanged, TextBox10.TextChanged
 
         On Error Resume Next
 
@@ -57,6 +57,11 @@ Partial Public Class fmOptions
             TextBox10.BackColor = Color.White
         End If
 
+    End Sub
+
+    ' The prize field size is not valid for the Off or XS panel width (see Label10).
+    Private Sub RadioWP_CheckedChanged(sender As Object, e As EventArgs) Handles RadioWP1.CheckedChanged, RadioWP2.CheckedChanged
+        TextBox83.Enabled = Not (RadioWP1.Checked Or RadioWP2.Checked)
     End Sub
 
     ''' <summary>
@@ -179,7 +184,7 @@ Partial Public Class fmOptions
 
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
 
         On Error Resume Next
 
@@ -194,7 +199,7 @@ Partial Public Class fmOptions
 
     End Sub
 
-    Private Sub Button6_Click(sender As Object, e As EventArgs)
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
 
         On Error Resume Next
 
@@ -210,7 +215,7 @@ Partial Public Class fmOptions
 
     End Sub
 
-    Private Sub Button8_Click(sender As Object, e As EventArgs)
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
 
         On Error Resume Next
 
@@ -226,7 +231,7 @@ Partial Public Class fmOptions
 
     End Sub
 
-    Private Sub Button10_Click(sender As Object, e As EventArgs)
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
 
         ' Here On Error Resume Next lets the remaining assignments, the Save and the Close still
         ' run if any single statement fails.
