@@ -1,9 +1,6 @@
 Imports System.Drawing
 Imports System.Reflection
 
-' The windows, My.Settings and the default form instances are shared: one test at a time.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>
 ''' The Options window, opened as the main window's Options button does (fmOptions.Show() on the
 ''' default instance), and Mega Raffle opened from its Configure button.
@@ -16,12 +13,6 @@ Public Class OptionsTests
         f.Show()
         Return f
     End Function
-
-    ''' <summary>Every setting back to its default, as the fresh temp folder had them.</summary>
-    Public Overrides Sub Dispose()
-        MyBase.Dispose()
-        Settings.Reset()
-    End Sub
 
     <Fact>
     Public Sub SaveStoresTheBoxesWithTheirDefaultsAndOpeningAgainShowsThem()

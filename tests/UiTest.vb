@@ -11,13 +11,13 @@ Imports System.Threading
 Public MustInherit Class UiTest
     Implements IDisposable
 
-    Protected Shared ReadOnly Work As String = Path.Combine(Path.GetTempPath(), "raffle-tests-" & Process.GetCurrentProcess().Id)
+    Protected Shared ReadOnly Work As String = Path.Combine(Path.GetTempPath(), "raffle-tests")
 
     Shared Sub New()
+        If Directory.Exists(Work) Then Directory.Delete(Work, True)
         Directory.CreateDirectory(Work)
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(Work, "config"))
         Environment.SetEnvironmentVariable("XDG_DATA_HOME", Path.Combine(Work, "data"))
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Directory.Delete(Work, True)
     End Sub
 
     ''' <summary>The message boxes answered by Answer, their texts in order.</summary>
