@@ -17,4 +17,13 @@ Public Class StartTests
         Assert.NotNull(form.PictureBox2.Image)
         Assert.NotNull(form.PictureBox3.Image)
     End Sub
+
+    <Fact>
+    Public Sub TheSettingsSavedAtStartKeepTheirDefaultsForTheNextStart()
+        OpenMain()
+        Settings.Reload()
+        Assert.Equal("members.txt", Settings.orig_members_file)
+        Assert.Equal("$500", Settings.orig_first_prize)
+        Assert.Equal(10, Settings.countdown)
+    End Sub
 End Class
