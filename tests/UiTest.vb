@@ -53,12 +53,11 @@ Public MustInherit Class UiTest
         End Get
     End Property
 
-    ''' <summary>Runs the window's messages for ms milliseconds, or until done returns True.</summary>
-    Protected Shared Sub Pump(ms As Integer, Optional done As Func(Of Boolean) = Nothing)
+    ''' <summary>Runs the window's messages for ms milliseconds.</summary>
+    Protected Shared Sub Pump(ms As Integer)
         Dim sw = Stopwatch.StartNew()
         Do While sw.ElapsedMilliseconds < ms
             Application.DoEvents()
-            If done IsNot Nothing AndAlso done() Then Exit Do
             Thread.Sleep(5)
         Loop
     End Sub
