@@ -825,7 +825,7 @@ Partial Public Class fmOptions
     End Sub
     ''' <summary>
     ''' Lets the organiser pick a members list text file and puts its full path in TextBox63.
-    ''' Button20 and Button22 do the same for TextBox64 and TextBox76.
+    ''' Button20, Button21 and Button22 do the same for TextBox64, TextBox70 and TextBox76.
     ''' </summary>
     Private Sub Button19_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button19.Click
         On Error Resume Next
@@ -855,6 +855,19 @@ Partial Public Class fmOptions
 
         If opFile.ShowDialog() = Windows.Forms.DialogResult.OK Then
             TextBox64.Text = opFile.FileName
+        End If
+    End Sub
+    Private Sub Button21_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button21.Click
+        On Error Resume Next
+        Dim opFile As OpenFileDialog
+
+        opFile = New OpenFileDialog
+        opFile.FileName = "members"
+        opFile.DefaultExt = ".txt"
+        opFile.Filter = "Text documents (.txt)|*.txt"
+
+        If opFile.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            TextBox70.Text = opFile.FileName
         End If
     End Sub
     Private Sub Button22_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button22.Click
