@@ -93,34 +93,34 @@ Partial Public Class main
                 seqEnd = seqEnd + (seqEnd / (100 - val7)) * val7
             End Using
             Randomize()
-            ' Assigning the Double to an Integer rounds it, so each pick falls in 1 to seqEnd.
+            ' Int truncates the scaled value, so each pick falls evenly in 1 to seqEnd.
             ' Five distinct picks need at least five slots.
-            seqFifth = (seqEnd - 1) * Rnd() + 1
-            seqFourth = (seqEnd - 1) * Rnd() + 1
+            seqFifth = Int(seqEnd * Rnd()) + 1
+            seqFourth = Int(seqEnd * Rnd()) + 1
             ' One retry counter is shared by all four loops, so 500 is the total for the whole
             ' draw, not per pick. Once it reaches 500, the later loops are skipped and optError
             ' runs only once.
             seqError = 1
             Do While seqFifth = seqFourth And seqError < 500
-                seqFourth = (seqEnd - 1) * Rnd() + 1
+                seqFourth = Int(seqEnd * Rnd()) + 1
                 seqError = seqError + 1
                 If seqError = 500 Then Call optError()
             Loop
-            seqThird = (seqEnd - 1) * Rnd() + 1
+            seqThird = Int(seqEnd * Rnd()) + 1
             Do While (seqThird = seqFourth Or seqThird = seqFifth) And seqError < 500
-                seqThird = (seqEnd - 1) * Rnd() + 1
+                seqThird = Int(seqEnd * Rnd()) + 1
                 seqError = seqError + 1
                 If seqError = 500 Then Call optError()
             Loop
-            seqSecond = (seqEnd - 1) * Rnd() + 1
+            seqSecond = Int(seqEnd * Rnd()) + 1
             Do While (seqSecond = seqFourth Or seqSecond = seqFifth Or seqSecond = seqThird) And seqError < 500
-                seqSecond = (seqEnd - 1) * Rnd() + 1
+                seqSecond = Int(seqEnd * Rnd()) + 1
                 seqError = seqError + 1
                 If seqError = 500 Then Call optError()
             Loop
-            seqFirst = (seqEnd - 1) * Rnd() + 1
+            seqFirst = Int(seqEnd * Rnd()) + 1
             Do While (seqFirst = seqSecond Or seqFirst = seqFourth Or seqFirst = seqFifth Or seqFirst = seqThird) And seqError < 500
-                seqFirst = (seqEnd - 1) * Rnd() + 1
+                seqFirst = Int(seqEnd * Rnd()) + 1
                 seqError = seqError + 1
                 If seqError = 500 Then Call optError()
             Loop
@@ -229,6 +229,10 @@ Partial Public Class main
         Else
             seqStart = 0
         End If
+        If val11 - val12 < 4 Then
+            Call optError()
+            Exit Sub
+        End If
         ' The range val12 to val11 is inclusive, so the arrays hold lastnum + 1 entries.
         Dim lastnum As Integer = val11 - val12 'The end number for each array
         Dim index As Integer = 0
@@ -259,7 +263,7 @@ Partial Public Class main
             ' moves into its place, and the pool shrinks by one. This continues until only one
             ' number is left.
             Do While lastnum > 0
-                index = lastnum * Rnd()
+                index = Int((lastnum + 1) * Rnd())
                 rlms(loopone) = updated_numbers(index) 'copy random entry to tally array
                 updated_numbers(index) = updated_numbers(lastnum)
                 lastnum = lastnum - 1
@@ -278,8 +282,8 @@ Partial Public Class main
                 My.Settings.recover_rlms = My.Settings.recover_rlms + rlms(i).ToString + ";"
             Next
         End If
-        ' The last five entries of the shuffled order are the winners. This needs val11 - val12 to
-        ' be at least 4, or the indexes below go negative.
+        ' The last five entries of the shuffled order are the winners. The check above keeps
+        ' val11 - val12 at least 4, so the indexes below do not go negative.
         If opt13 = "" Then
             index = rlms(val11 - val12 - 4)
             Label12.Text = index.ToString("000")
