@@ -68,6 +68,8 @@ Partial Public Class main
         ' Frames 1 to 21 replace newImage with a shared bitmap, so only frame 22 draws through
         ' imagegraphicstemp, onto this fresh bitmap. bmp22 itself is never written to here.
         Dim newImage As Image = New Bitmap(rect.Width, rect.Height, gr)
+        gr.Dispose()
+        Dim freshImage As Image = newImage
         Dim imagegraphicstemp As Graphics = Graphics.FromImage(newImage)
         Dim voice As String = " "
 
@@ -313,6 +315,10 @@ Partial Public Class main
 
         PictureBox3.Image = newImage
         PictureBox3.Refresh()
+        imagegraphicstemp.Dispose()
+        If newImage IsNot freshImage Then
+            freshImage.Dispose()
+        End If
 
         'deal with SAPI
         If (seqGolfer = 1) And (flg7) Then
