@@ -5,6 +5,8 @@ Partial Public Class main
 
     Friend WithEvents Timer6 As System.Windows.Forms.Timer
 
+    Private lastCanvas As Image
+
 
 #Region "Timers"
 
@@ -14,7 +16,9 @@ Partial Public Class main
         ' painted onto it. Every other frame replaces it with a preloaded image.
         Dim g As Graphics = CreateGraphics
         Dim bmp As Image = New Bitmap(rect.Width, rect.Height, g)
+        g.Dispose()
         Dim gfx As Graphics = Graphics.FromImage(bmp)
+        Dim canvas As Image = bmp
 
         Dim msg As String = " "
 
@@ -166,8 +170,17 @@ Partial Public Class main
 
         seqGolfer += 1
 
+        gfx.Dispose()
+        If bmp IsNot canvas Then canvas.Dispose()
+
         PictureBox3.Image = bmp
         PictureBox3.Refresh()
+
+        If lastCanvas IsNot Nothing AndAlso lastCanvas IsNot PictureBox3.Image Then
+            lastCanvas.Dispose()
+            lastCanvas = Nothing
+        End If
+        If bmp Is canvas Then lastCanvas = canvas
 
         ' Only true on the tick after frame 22. Flag 1 makes SAPI speak asynchronously, so the
         ' timer is not blocked.
