@@ -438,8 +438,13 @@ Partial Public Class fmOptions
             End If
         Else
             If IO.File.Exists(My.Settings.back_image) Then
-                ' Image.FromFile keeps the file open for as long as the image is in use.
-                main.BackgroundImage = Image.FromFile(My.Settings.back_image)
+                ' Image.FromFile keeps the file open, so a copy is shown and the loaded image is
+                ' disposed straight away, along with the image it replaces.
+                Dim oldBack As Image = main.BackgroundImage
+                Dim loadedBack As Image = Image.FromFile(My.Settings.back_image)
+                main.BackgroundImage = New Bitmap(loadedBack)
+                loadedBack.Dispose()
+                If oldBack IsNot Nothing AndAlso oldBack IsNot main.BackgroundImage Then oldBack.Dispose()
             Else
                 ' A missing or blank path clears the background rather than keeping the previous
                 ' image.
