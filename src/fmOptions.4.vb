@@ -18,16 +18,17 @@ Partial Public Class fmOptions
         If TextBox12.Text = "" Then TextBox12.Text = "0"
         If TextBox11.Text = "" Then TextBox11.Text = "0"
         ' Under On Error Resume Next, text that CDbl cannot read, such as "12a", skips this
-        ' assignment. The value then stays at the Double default of 0, and the check runs as if
-        ' the box held 0.
+        ' assignment. The error is noted instead, and both boxes are shown red.
+        Err.Clear()
         Dim int1 As Double = CDbl(TextBox12.Text)
         Dim int2 As Double = CDbl(TextBox11.Text)
+        Dim badEntry As Boolean = (Err.Number <> 0)
 
         ' Red when the low value (TextBox12) exceeds the high value (TextBox11), the span exceeds
         ' 999, or the high value exceeds 1000. Equal values pass. For example, 1 and 1000 pass, 0
         ' and 1000 fail on a span of 1000, and 2 and 1001 fail on the upper limit even though the
         ' span is 999.
-        If int1 > int2 Or int2 - int1 > 999 Or int2 > 1000 Then
+        If badEntry Or int1 > int2 Or int2 - int1 > 999 Or int2 > 1000 Then
             TextBox11.BackColor = Color.Red
             TextBox12.BackColor = Color.Red
         Else
