@@ -199,6 +199,8 @@ Partial Public Class fmOptions
         ' A new synthesizer is created on every call, so settings made here apply only to this one
         ' utterance.
         Dim lingo As New Speech.Synthesis.SpeechSynthesizer
+        ' The synthesizer is released once it has finished speaking.
+        AddHandler lingo.SpeakCompleted, AddressOf spk_lingo_done
         With lingo
             ' Volume runs from 0 to 100, so 100 is the loudest setting. Rate runs from -10 to 10
             ' with 0 as normal speed, so 1 is slightly faster than normal.
@@ -212,6 +214,10 @@ Partial Public Class fmOptions
             ' is read.
             .SpeakAsync(lang)
         End With
+    End Sub
+    Private Sub spk_lingo_done(ByVal sender As Object, ByVal e As Speech.Synthesis.SpeakCompletedEventArgs)
+        On Error Resume Next
+        DirectCast(sender, Speech.Synthesis.SpeechSynthesizer).Dispose()
     End Sub
     ''' <summary>
     ''' spk01 to spk90 each pair one lingo box with its own number as a string literal. If a box is
