@@ -28,6 +28,7 @@ Public Class fmReBuy
         For x = 0 To countLoops
             strArrayFull(x) = sNew(x) 'Read recover_rlms into array
         Next
+        On Error GoTo 0
         Dim y As Integer
         ' Only the first recover_seqStart entries have been drawn; those not re-bought stay
         ' excluded.
@@ -38,7 +39,7 @@ Public Class fmReBuy
             End If
         Next
         ' Strips the trailing comma.
-        rbnumbers = rbnumbers.Remove(Len(rbnumbers) - 1, 1)
+        If Len(rbnumbers) > 0 Then rbnumbers = rbnumbers.Remove(Len(rbnumbers) - 1, 1)
 
         'Save the reverse raffle exclusion numbers.
         My.Settings.lms_excl_nums = rbnumbers
@@ -63,14 +64,16 @@ Public Class fmReBuy
         'calculate current odds.
         Dim percentage As Decimal
         ' For example, 400 live numbers give 0.25 %.
-        percentage = 1 / num_live * 100
-        lms_curr_odds.Text = Math.Round(percentage, 4).ToString & " %"
+        If num_live > 0 Then
+            percentage = 1 / num_live * 100
+            lms_curr_odds.Text = Math.Round(percentage, 4).ToString & " %"
+        End If
 
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         On Error Resume Next
-        Dim tickPrice, tot_re_buy, tot_lms_tix, live_tix, RR_price As Integer
+        Dim tickPrice As Decimal, tot_re_buy, tot_lms_tix, live_tix, RR_price As Integer
         ' A non-numeric entry leaves the value at 0, so the check below skips the calculation.
         tickPrice = lms_tick_price.Text
         tot_re_buy = lms_ticks_rebuy.Text
