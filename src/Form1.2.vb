@@ -447,32 +447,32 @@ Partial Public Class main
         seqGolfer = val21
         Randomize()
         SAPI = CreateObject("SAPI.spvoice")
-        ' CInt rounds, so picks fall in val9 to val10 inclusive. Picks are compared as text. The
-        ' range must hold at least five numbers: for example, val9 = 1 and val10 = 4 gives only
-        ' four values, so the retries run out and the error shows.
-        txtFifth = CInt((val10 - val9) * Rnd() + val9).ToString
-        txtFourth = CInt((val10 - val9) * Rnd() + val9).ToString
+        ' Int truncates the scaled value, so picks fall evenly in val9 to val10 inclusive. Picks are
+        ' compared as text. The range must hold at least five numbers: for example, val9 = 1 and
+        ' val10 = 4 gives only four values, so the retries run out and the error shows.
+        txtFifth = CInt(Int((val10 - val9 + 1) * Rnd()) + val9).ToString
+        txtFourth = CInt(Int((val10 - val9 + 1) * Rnd()) + val9).ToString
         seqError = 1
         Do While (txtFifth = txtFourth) And seqError < 500
-            txtFourth = CInt((val10 - val9) * Rnd() + val9).ToString
+            txtFourth = CInt(Int((val10 - val9 + 1) * Rnd()) + val9).ToString
             seqError = seqError + 1
             If seqError = 500 Then Call optError()
         Loop
-        txtThird = CInt((val10 - val9) * Rnd() + val9).ToString
+        txtThird = CInt(Int((val10 - val9 + 1) * Rnd()) + val9).ToString
         Do While (txtThird = txtFourth Or txtThird = txtFifth) And seqError < 500
-            txtThird = CInt((val10 - val9) * Rnd() + val9).ToString
+            txtThird = CInt(Int((val10 - val9 + 1) * Rnd()) + val9).ToString
             seqError = seqError + 1
             If seqError = 500 Then Call optError()
         Loop
-        txtSecond = CInt((val10 - val9) * Rnd() + val9).ToString
+        txtSecond = CInt(Int((val10 - val9 + 1) * Rnd()) + val9).ToString
         Do While (txtSecond = txtFourth Or txtSecond = txtFifth Or txtSecond = txtThird) And seqError < 500
-            txtSecond = CInt((val10 - val9) * Rnd() + val9).ToString
+            txtSecond = CInt(Int((val10 - val9 + 1) * Rnd()) + val9).ToString
             seqError = seqError + 1
             If seqError = 500 Then Call optError()
         Loop
-        txtFirst = CInt((val10 - val9) * Rnd() + val9).ToString
+        txtFirst = CInt(Int((val10 - val9 + 1) * Rnd()) + val9).ToString
         Do While (txtFirst = txtSecond Or txtFirst = txtFourth Or txtFirst = txtFifth Or txtFirst = txtThird) And seqError < 500
-            txtFirst = CInt((val10 - val9) * Rnd() + val9).ToString
+            txtFirst = CInt(Int((val10 - val9 + 1) * Rnd()) + val9).ToString
             seqError = seqError + 1
             If seqError = 500 Then Call optError()
         Loop
