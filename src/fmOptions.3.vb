@@ -365,10 +365,12 @@ Partial Public Class fmOptions
             TextBox7.Text = "0"
         End If
         Dim lim As Double
+        Err.Clear()
         lim = CDbl(TextBox7.Text)
         ' Valid values run from 0 to 95, both ends included. For example, 95 is white and 95.5 is
-        ' red. Any other value colours the box red but does not stop it being kept.
-        If lim < 0 Or lim > 95 Then
+        ' red. Any other value, or text that is not a number, colours the box red but does not
+        ' stop it being kept.
+        If Err.Number <> 0 Or lim < 0 Or lim > 95 Then
             TextBox7.BackColor = Color.Red
         Else
             TextBox7.BackColor = Color.White

@@ -44,13 +44,15 @@ Partial Public Class fmOptions
 
         If TextBox9.Text = "" Then TextBox9.Text = "0"
         If TextBox10.Text = "" Then TextBox10.Text = "0"
+        Err.Clear()
         Dim int1 As Double = CDbl(TextBox9.Text)
         Dim int2 As Double = CDbl(TextBox10.Text)
+        Dim badEntry As Boolean = (Err.Number <> 0)
 
 
-        ' Only the order is checked for this pair, with no span or upper limit. 7 and 7 pass, and
-        ' 8 and 7 turn red.
-        If int1 > int2 Then
+        ' Beside text that is not a number, only the order is checked for this pair, with no span
+        ' or upper limit. 7 and 7 pass, and 8 and 7 turn red.
+        If badEntry Or int1 > int2 Then
             TextBox9.BackColor = Color.Red
             TextBox10.BackColor = Color.Red
         Else
