@@ -110,15 +110,21 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub RaffleWithTooFewNumbersShowsTheErrorAndRevealsNothing()
+    Public Sub RaffleAndLastManStandingWithTooFewNumbersShowTheErrorAndRevealNothing()
         Settings.rd_start_1 = 1
         Settings.rd_last_1 = 4
+        Settings.lms_start = 1
+        Settings.lms_last = 4
         Dim m = OpenMain()
         Answer("OK")
         m.Button3.PerformClick()
         Assert.Contains(Said, Function(t) t.Contains("not provided sufficient numbers"))
         Assert.False(m.Timer3.Enabled)
         Assert.True(m.Button3.Enabled)
+        m.Button2.PerformClick()
+        Assert.Equal(2, Said.Where(Function(t) t.Contains("not provided sufficient numbers")).Count())
+        Assert.False(m.Button5.Visible)
+        Assert.True(m.Button2.Enabled)
     End Sub
 
     Private Shared Function Grid(m As Global.Raffle.main) As IEnumerable(Of Label)

@@ -80,6 +80,8 @@ Public Class OptionsTests
         f.TextBox7.Text = ""
         Assert.Equal("0", f.TextBox7.Text)
         Assert.Equal(Color.White, f.TextBox7.BackColor)
+        f.TextBox7.Text = "5a"
+        Assert.Equal(Color.Red, f.TextBox7.BackColor)
         ' LMS numbers: the span may not pass 999, nor the last number 1000
         f.TextBox12.Text = "1"
         f.TextBox11.Text = "1001"
@@ -88,12 +90,18 @@ Public Class OptionsTests
         Assert.Equal({Color.White, Color.White}, {f.TextBox11.BackColor, f.TextBox12.BackColor})
         f.TextBox12.Text = "0"
         Assert.Equal({Color.Red, Color.Red}, {f.TextBox11.BackColor, f.TextBox12.BackColor})
+        ' text that is not a number
+        f.TextBox11.Text = "500"
+        f.TextBox12.Text = "1a"
+        Assert.Equal({Color.Red, Color.Red}, {f.TextBox11.BackColor, f.TextBox12.BackColor})
         ' raffle range 1: start after last
         f.TextBox10.Text = "7"
         f.TextBox9.Text = "8"
         Assert.Equal({Color.Red, Color.Red}, {f.TextBox9.BackColor, f.TextBox10.BackColor})
         f.TextBox10.Text = "8"
         Assert.Equal({Color.White, Color.White}, {f.TextBox9.BackColor, f.TextBox10.BackColor})
+        f.TextBox9.Text = "8a"
+        Assert.Equal({Color.Red, Color.Red}, {f.TextBox9.BackColor, f.TextBox10.BackColor})
         Assert.Equal({True, False}, {Refused(f.TextBox40, "a"c), Refused(f.TextBox40, "5"c)})
         Assert.Equal({True, False}, {Refused(f.TextBox24, " "c), Refused(f.TextBox24, ","c)})
     End Sub
