@@ -1,4 +1,0 @@
-Partial Class fmOptions
-    Inherits System.Windows.Forms.Form
-
-End Class
