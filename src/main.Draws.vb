@@ -18,22 +18,22 @@ Partial Public Class main
     Private seqGolfer As Integer
     Private seqDraw As Integer
     Private seqError As Integer
-    Private opt1 As String
-    Private opt8 As String
-    Private opt13 As String
+    Private membersFile As String
+    Private rafflePrefix As String
+    Private lmsPrefix As String
     Private killOne As String
-    Private flg1 As Boolean
-    Private flg2 As Boolean
-    Private flg3 As Boolean
-    Private flg4 As Boolean
-    Private flg5 As Boolean
-    Private flg8 As Boolean
-    Private val7 As Integer
-    Private val9 As Integer
-    Private val10 As Integer
-    Private val11 As Integer
-    Private val12 As Integer
-    Private val21 As Integer
+    Private drawFirst As Boolean
+    Private drawSecond As Boolean
+    Private drawThird As Boolean
+    Private drawFourth As Boolean
+    Private drawFifth As Boolean
+    Private verbalSounds As Boolean
+    Private outOfBounds As Integer
+    Private raffleStart As Integer
+    Private raffleLast As Integer
+    Private lmsLast As Integer
+    Private lmsStart As Integer
+    Private countdown As Integer
     Private seqEnd As Integer
     Private seqStart As Integer
     Private rlms As Integer()
@@ -75,22 +75,22 @@ Partial Public Class main
             buttons_Off()
             seqDraw = 5
             setupScreen(1)
-            seqGolfer = val21
+            seqGolfer = countdown
             seqEnd = 0
             TableLayoutPanel2.Visible = True
-            Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(opt1)
+            Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(membersFile)
                 Do Until MyReader.EndOfData = True
                     txtFirst = MyReader.ReadLine
                     seqEnd = seqEnd + 1
                 Loop
-                ' The clamp keeps 100 - val7 from reaching zero on the next line and keeps the
-                ' padding from going negative.
-                If val7 < 0 Then val7 = 0
-                If val7 > 95 Then val7 = 95
-                ' Pads the slot count so val7 percent of the slots lie past the last line of the
-                ' file. For example, 80 lines with val7 = 20 gives 80 + (80 / 80) * 20 = 100
-                ' slots, and picks 81 to 100 show "Out Of Bounds".
-                seqEnd = seqEnd + (seqEnd / (100 - val7)) * val7
+                ' The clamp keeps 100 - outOfBounds from reaching zero on the next line and keeps
+                ' the padding from going negative.
+                If outOfBounds < 0 Then outOfBounds = 0
+                If outOfBounds > 95 Then outOfBounds = 95
+                ' Pads the slot count so outOfBounds percent of the slots lie past the last line of
+                ' the file. For example, 80 lines with outOfBounds = 20 gives 80 + (80 / 80) * 20 =
+                ' 100 slots, and picks 81 to 100 show "Out Of Bounds".
+                seqEnd = seqEnd + (seqEnd / (100 - outOfBounds)) * outOfBounds
             End Using
             Randomize()
             ' Int truncates the scaled value, so each pick falls evenly in 1 to seqEnd.
@@ -126,7 +126,7 @@ Partial Public Class main
             Loop
             ' The reveal timer starts only when all five picks are distinct.
             If seqError < 500 Then Timer3.Enabled = True
-            Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(opt1)
+            Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(membersFile)
                 ' Any pick beyond the real line count matches no line and keeps this text.
                 txtFirst = "Out Of Bounds"
                 txtSecond = "Out Of Bounds"
@@ -216,10 +216,10 @@ Partial Public Class main
         buttons_Off()
         seqDraw = 5
         setupScreen(2)
-        seqGolfer = val21
+        seqGolfer = countdown
         TableLayoutPanel2.Visible = True
         Randomize()
-        seqEnd = val11 - val12
+        seqEnd = lmsLast - lmsStart
         TextBox1.Text = ""
         If My.Settings.recover = True Then
             ' recover_seqStart is 1-based. Subtracting 1 gives the count of draws already made,
@@ -229,12 +229,12 @@ Partial Public Class main
         Else
             seqStart = 0
         End If
-        If val11 - val12 < 4 Then
+        If lmsLast - lmsStart < 4 Then
             Call optError()
             Exit Sub
         End If
-        ' The range val12 to val11 is inclusive, so the arrays hold lastnum + 1 entries.
-        Dim lastnum As Integer = val11 - val12 'The end number for each array
+        ' The range lmsStart to lmsLast is inclusive, so the arrays hold lastnum + 1 entries.
+        Dim lastnum As Integer = lmsLast - lmsStart 'The end number for each array
         Dim index As Integer = 0
         Dim loopone As Integer = 0
         Dim updated_numbers(lastnum) As Object
@@ -256,7 +256,7 @@ Partial Public Class main
             Next
         End If
         For n = 0 To lastnum
-            updated_numbers(n) = (val12 + n) 'populate the entire updated_numbers array
+            updated_numbers(n) = (lmsStart + n) 'populate the entire updated_numbers array
         Next
         If My.Settings.recover = False Then
             ' This shuffles without repeats. A random remaining entry is taken, the last entry
@@ -273,8 +273,8 @@ Partial Public Class main
             Loop
             ' The last number remaining fills the final slot, so rlms holds every number in the
             ' range exactly once.
-            rlms(val11 - val12) = updated_numbers(0)
-            lastnum = val11 - val12
+            rlms(lmsLast - lmsStart) = updated_numbers(0)
+            lastnum = lmsLast - lmsStart
             ' The order is saved as semicolon-separated text so a later run can resume the same
             ' draw.
             My.Settings.recover_rlms = ""
@@ -283,29 +283,29 @@ Partial Public Class main
             Next
         End If
         ' The last five entries of the shuffled order are the winners. The check above keeps
-        ' val11 - val12 at least 4, so the indexes below do not go negative.
-        If opt13 = "" Then
-            index = rlms(val11 - val12 - 4)
+        ' lmsLast - lmsStart at least 4, so the indexes below do not go negative.
+        If lmsPrefix = "" Then
+            index = rlms(lmsLast - lmsStart - 4)
             Label12.Text = index.ToString("000")
-            index = rlms(val11 - val12 - 3)
+            index = rlms(lmsLast - lmsStart - 3)
             Label11.Text = index.ToString("000")
-            index = rlms(val11 - val12 - 2)
+            index = rlms(lmsLast - lmsStart - 2)
             Label10.Text = index.ToString("000")
-            index = rlms(val11 - val12 - 1)
+            index = rlms(lmsLast - lmsStart - 1)
             Label9.Text = index.ToString("000")
-            index = rlms(val11 - val12)
+            index = rlms(lmsLast - lmsStart)
             Label8.Text = index.ToString("000")
         Else
-            index = rlms(val11 - val12 - 4)
-            Label12.Text = opt13 + "-" + index.ToString("000")
-            index = rlms(val11 - val12 - 3)
-            Label11.Text = opt13 + "-" + index.ToString("000")
-            index = rlms(val11 - val12 - 2)
-            Label10.Text = opt13 + "-" + index.ToString("000")
-            index = rlms(val11 - val12 - 1)
-            Label9.Text = opt13 + "-" + index.ToString("000")
-            index = rlms(val11 - val12)
-            Label8.Text = opt13 + "-" + index.ToString("000")
+            index = rlms(lmsLast - lmsStart - 4)
+            Label12.Text = lmsPrefix + "-" + index.ToString("000")
+            index = rlms(lmsLast - lmsStart - 3)
+            Label11.Text = lmsPrefix + "-" + index.ToString("000")
+            index = rlms(lmsLast - lmsStart - 2)
+            Label10.Text = lmsPrefix + "-" + index.ToString("000")
+            index = rlms(lmsLast - lmsStart - 1)
+            Label9.Text = lmsPrefix + "-" + index.ToString("000")
+            index = rlms(lmsLast - lmsStart)
+            Label8.Text = lmsPrefix + "-" + index.ToString("000")
         End If
         If My.Settings.recover = True Then
             Button5.Text = "Continue"
@@ -319,13 +319,13 @@ Partial Public Class main
         My.Settings.Save()
     End Sub
     ''' <summary>
-    ''' Numbers the panel's labels in control order, starting at val12. Every control, not only
-    ''' labels, uses up a number. Labels past val11 stay as HideControl left them.
+    ''' Numbers the panel's labels in control order, starting at lmsStart. Every control, not only
+    ''' labels, uses up a number. Labels past lmsLast stay as HideControl left them.
     ''' </summary>
     Private Sub SetText(ByVal container As Control)
-        Dim index As Integer = val12
+        Dim index As Integer = lmsStart
         For Each ctrl As Control In container.Controls
-            If index <= val11 Then
+            If index <= lmsLast Then
                 If TypeOf ctrl Is Label Then
                     ctrl.Text = index.ToString("000")
                     ctrl.BackColor = Drawing.Color.Black
@@ -375,7 +375,7 @@ Partial Public Class main
     ''' loops.
     ''' </summary>
     Private Sub optError()
-        If flg8 = True Then
+        If verbalSounds = True Then
             With SAPI
                 .Volume = 100
                 .Rate = -3
@@ -405,23 +405,23 @@ Partial Public Class main
         Label15.Visible = False
         Label16.Visible = False
         Label17.Visible = False
-        If flg1 = True Then
+        If drawFirst = True Then
             Label3.Visible = True
             Label13.Visible = True
         End If
-        If flg2 = True Then
+        If drawSecond = True Then
             Label4.Visible = True
             Label14.Visible = True
         End If
-        If flg3 = True Then
+        If drawThird = True Then
             Label5.Visible = True
             Label15.Visible = True
         End If
-        If flg4 = True Then
+        If drawFourth = True Then
             Label6.Visible = True
             Label16.Visible = True
         End If
-        If flg5 = True Then
+        If drawFifth = True Then
             Label7.Visible = True
             Label17.Visible = True
         End If
@@ -444,65 +444,66 @@ Partial Public Class main
         buttons_Off()
         seqDraw = 5
         setupScreen(3)
-        seqGolfer = val21
+        seqGolfer = countdown
         Randomize()
         SAPI = CreateObject("SAPI.spvoice")
-        ' Int truncates the scaled value, so picks fall evenly in val9 to val10 inclusive. Picks are
-        ' compared as text. The range must hold at least five numbers: for example, val9 = 1 and
-        ' val10 = 4 gives only four values, so the retries run out and the error shows.
-        txtFifth = CInt(Int((val10 - val9 + 1) * Rnd()) + val9).ToString
-        txtFourth = CInt(Int((val10 - val9 + 1) * Rnd()) + val9).ToString
+        ' Int truncates the scaled value, so picks fall evenly in raffleStart to raffleLast
+        ' inclusive. Picks are compared as text. The range must hold at least five numbers: for
+        ' example, raffleStart = 1 and raffleLast = 4 gives only four values, so the retries run out
+        ' and the error shows.
+        txtFifth = CInt(Int((raffleLast - raffleStart + 1) * Rnd()) + raffleStart).ToString
+        txtFourth = CInt(Int((raffleLast - raffleStart + 1) * Rnd()) + raffleStart).ToString
         seqError = 1
         Do While (txtFifth = txtFourth) And seqError < 500
-            txtFourth = CInt(Int((val10 - val9 + 1) * Rnd()) + val9).ToString
+            txtFourth = CInt(Int((raffleLast - raffleStart + 1) * Rnd()) + raffleStart).ToString
             seqError = seqError + 1
             If seqError = 500 Then Call optError()
         Loop
-        txtThird = CInt(Int((val10 - val9 + 1) * Rnd()) + val9).ToString
+        txtThird = CInt(Int((raffleLast - raffleStart + 1) * Rnd()) + raffleStart).ToString
         Do While (txtThird = txtFourth Or txtThird = txtFifth) And seqError < 500
-            txtThird = CInt(Int((val10 - val9 + 1) * Rnd()) + val9).ToString
+            txtThird = CInt(Int((raffleLast - raffleStart + 1) * Rnd()) + raffleStart).ToString
             seqError = seqError + 1
             If seqError = 500 Then Call optError()
         Loop
-        txtSecond = CInt(Int((val10 - val9 + 1) * Rnd()) + val9).ToString
+        txtSecond = CInt(Int((raffleLast - raffleStart + 1) * Rnd()) + raffleStart).ToString
         Do While (txtSecond = txtFourth Or txtSecond = txtFifth Or txtSecond = txtThird) And seqError < 500
-            txtSecond = CInt(Int((val10 - val9 + 1) * Rnd()) + val9).ToString
+            txtSecond = CInt(Int((raffleLast - raffleStart + 1) * Rnd()) + raffleStart).ToString
             seqError = seqError + 1
             If seqError = 500 Then Call optError()
         Loop
-        txtFirst = CInt(Int((val10 - val9 + 1) * Rnd()) + val9).ToString
+        txtFirst = CInt(Int((raffleLast - raffleStart + 1) * Rnd()) + raffleStart).ToString
         Do While (txtFirst = txtSecond Or txtFirst = txtFourth Or txtFirst = txtFifth Or txtFirst = txtThird) And seqError < 500
-            txtFirst = CInt(Int((val10 - val9 + 1) * Rnd()) + val9).ToString
+            txtFirst = CInt(Int((raffleLast - raffleStart + 1) * Rnd()) + raffleStart).ToString
             seqError = seqError + 1
             If seqError = 500 Then Call optError()
         Loop
         If My.Settings.reverse = True Then
-            If opt8 = "" Then
+            If rafflePrefix = "" Then
                 Label12.Text = txtFirst
                 Label11.Text = txtSecond
                 Label10.Text = txtThird
                 Label9.Text = txtFourth
                 Label8.Text = txtFifth
             Else
-                Label12.Text = opt8 + "-" + txtFirst
-                Label11.Text = opt8 + "-" + txtSecond
-                Label10.Text = opt8 + "-" + txtThird
-                Label9.Text = opt8 + "-" + txtFourth
-                Label8.Text = opt8 + "-" + txtFifth
+                Label12.Text = rafflePrefix + "-" + txtFirst
+                Label11.Text = rafflePrefix + "-" + txtSecond
+                Label10.Text = rafflePrefix + "-" + txtThird
+                Label9.Text = rafflePrefix + "-" + txtFourth
+                Label8.Text = rafflePrefix + "-" + txtFifth
             End If
         Else
-            If opt8 = "" Then
+            If rafflePrefix = "" Then
                 Label12.Text = txtFifth
                 Label11.Text = txtFourth
                 Label10.Text = txtThird
                 Label9.Text = txtSecond
                 Label8.Text = txtFirst
             Else
-                Label12.Text = opt8 + "-" + txtFifth
-                Label11.Text = opt8 + "-" + txtFourth
-                Label10.Text = opt8 + "-" + txtThird
-                Label9.Text = opt8 + "-" + txtSecond
-                Label8.Text = opt8 + "-" + txtFirst
+                Label12.Text = rafflePrefix + "-" + txtFifth
+                Label11.Text = rafflePrefix + "-" + txtFourth
+                Label10.Text = rafflePrefix + "-" + txtThird
+                Label9.Text = rafflePrefix + "-" + txtSecond
+                Label8.Text = rafflePrefix + "-" + txtFirst
             End If
         End If
         ' No timer is started when the retries ran out, so the error result is never revealed.

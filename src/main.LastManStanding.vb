@@ -53,7 +53,7 @@ Partial Public Class main
             bmp = bmp9
             ' The swing sound starts on frame 9 so it plays during the swing animation, not at its
             ' start.
-            If flg8 Then My.Computer.Audio.Play(My.Resources.golf_swing, AudioPlayMode.Background)
+            If verbalSounds Then My.Computer.Audio.Play(My.Resources.golf_swing, AudioPlayMode.Background)
 
         ElseIf (seqGolfer = 10) Then
             bmp = bmp10
@@ -115,7 +115,7 @@ Partial Public Class main
             ' spoken on that frame.
             seqGolfer = 0
             ' Checked before seqLMS is incremented. The draw pauses here and waits for Continue.
-            If seqLMS = val20 Then
+            If seqLMS = lmsDraws Then
                 Timer5.Enabled = False
                 Button5.Text = "Continue"
                 Button5.Visible = True
@@ -126,25 +126,25 @@ Partial Public Class main
             ' Places are matched against seqStart before it is incremented. The draw at seqEnd is
             ' the winner, and each earlier one counts down a place.
             If seqStart = (seqEnd - 4) Then
-                If flg5 Then
+                If drawFifth Then
                     Label12.Visible = True
                     msg = "Fifth place goes to, , " & killOne
                 End If
 
             ElseIf seqStart = (seqEnd - 3) Then
-                If flg4 Then
+                If drawFourth Then
                     msg = "Fourth place goes to, , " & killOne
                     Label11.Visible = True
                 End If
 
             ElseIf seqStart = (seqEnd - 2) Then
-                If flg3 Then
+                If drawThird Then
                     Label10.Visible = True
                     msg = "third place goes to, , " & killOne
                 End If
 
             ElseIf seqStart = (seqEnd - 1) Then
-                If flg2 Then
+                If drawSecond Then
                     Label9.Visible = True
                     msg = "second place goes to, , " & killOne
                 End If
@@ -184,7 +184,7 @@ Partial Public Class main
 
         ' Only true on the tick after frame 22. Flag 1 makes SAPI speak asynchronously, so the
         ' timer is not blocked.
-        If (seqGolfer = 1) And flg7 Then
+        If (seqGolfer = 1) And verbalWinners Then
             With SAPI
                 .Volume = 100
                 .Rate = -3

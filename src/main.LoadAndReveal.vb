@@ -7,18 +7,18 @@ Partial Public Class main
     Private lenAdvert As Integer
     Private startAdvert As Integer
 
-    Private opt2 As String
-    Private opt3 As String
-    Private opt4 As String
-    Private opt5 As String
-    Private opt6 As String
+    Private firstPrize As String
+    Private secondPrize As String
+    Private thirdPrize As String
+    Private fourthPrize As String
+    Private fifthPrize As String
 
-    Private opt19 As String
+    Private theme As String
 
-    Private flg6 As Boolean
-    Private flg7 As Boolean
+    Private verbalCountdown As Boolean
+    Private verbalWinners As Boolean
 
-    Private val20 As Integer
+    Private lmsDraws As Integer
 
     Private seqLMS As Integer
 
@@ -93,7 +93,7 @@ Partial Public Class main
             newImage = bmp9
             ' The swing sound starts on frame 9 and plays in the background, so the frames keep
             ' advancing while it plays.
-            If (flg8) Then
+            If (verbalSounds) Then
                 My.Computer.Audio.Play(My.Resources.golf_swing, AudioPlayMode.Background)
             End If
         ElseIf (seqGolfer = 10) Then
@@ -321,7 +321,7 @@ Partial Public Class main
         End If
 
         'deal with SAPI
-        If (seqGolfer = 1) And (flg7) Then
+        If (seqGolfer = 1) And (verbalWinners) Then
             With SAPI
                 .Volume = 100       '0 To 100
                 .Rate = -3        '-10 To 10
@@ -347,7 +347,7 @@ Partial Public Class main
         PictureBox3.Refresh()
 
         'sapi.voice
-        If (flg6) Then
+        If (verbalCountdown) Then
             With SAPI
                 .Volume = 100       '0 To 100
                 .Rate = -3        '-10 To 10
@@ -606,64 +606,64 @@ Partial Public Class main
     ''' Copies settings into fields and counts the enabled prizes.
     ''' </summary>
     Private Sub readOptions()
-        opt1 = My.Settings.orig_members_file
-        opt2 = My.Settings.orig_first_prize
-        opt3 = My.Settings.orig_second_prize
-        opt4 = My.Settings.orig_third_prize
-        opt5 = My.Settings.orig_fourth_prize
-        opt6 = My.Settings.orig_fifth_prize
-        val7 = My.Settings.out_of_bounds
-        opt8 = My.Settings.rd_pre_1
-        val9 = My.Settings.rd_start_1
-        val10 = My.Settings.rd_last_1
-        val11 = My.Settings.lms_last
-        val12 = My.Settings.lms_start
+        membersFile = My.Settings.orig_members_file
+        firstPrize = My.Settings.orig_first_prize
+        secondPrize = My.Settings.orig_second_prize
+        thirdPrize = My.Settings.orig_third_prize
+        fourthPrize = My.Settings.orig_fourth_prize
+        fifthPrize = My.Settings.orig_fifth_prize
+        outOfBounds = My.Settings.out_of_bounds
+        rafflePrefix = My.Settings.rd_pre_1
+        raffleStart = My.Settings.rd_start_1
+        raffleLast = My.Settings.rd_last_1
+        lmsLast = My.Settings.lms_last
+        lmsStart = My.Settings.lms_start
 
 
-        opt13 = My.Settings.lms_prefix
-        opt19 = My.Settings.orig_theme
+        lmsPrefix = My.Settings.lms_prefix
+        theme = My.Settings.orig_theme
 
-        val20 = My.Settings.lms_draws
-        val21 = My.Settings.countdown
+        lmsDraws = My.Settings.lms_draws
+        countdown = My.Settings.countdown
 
-        ' Each of opt14 to opt18 that is off lowers seqDraw by one, so seqDraw must hold 5 on
-        ' entry. With opt15 and opt18 off, 5 - 2 = 3 prizes. Only the count matters: the labels
-        ' used always start at Label8.
-        flg1 = My.Settings.orig_draw_first
-        If Not flg1 Then
+        ' Each of drawFirst to drawFifth that is off lowers seqDraw by one, so seqDraw must hold 5
+        ' on entry. With drawSecond and drawFifth off, 5 - 2 = 3 prizes. Only the count matters: the
+        ' labels used always start at Label8.
+        drawFirst = My.Settings.orig_draw_first
+        If Not drawFirst Then
             seqDraw -= 1
         End If
 
-        flg2 = My.Settings.orig_draw_second
-        If Not flg2 Then
+        drawSecond = My.Settings.orig_draw_second
+        If Not drawSecond Then
             seqDraw -= 1
         End If
 
-        flg3 = My.Settings.orig_draw_third
-        If Not flg3 Then
+        drawThird = My.Settings.orig_draw_third
+        If Not drawThird Then
             seqDraw -= 1
         End If
 
-        flg4 = My.Settings.orig_draw_fourth
-        If Not flg4 Then
+        drawFourth = My.Settings.orig_draw_fourth
+        If Not drawFourth Then
             seqDraw -= 1
         End If
 
-        flg5 = My.Settings.orig_draw_fifth
-        If Not flg5 Then
+        drawFifth = My.Settings.orig_draw_fifth
+        If Not drawFifth Then
             seqDraw -= 1
         End If
 
-        flg6 = My.Settings.verbal_countdown
-        flg7 = My.Settings.verbal_winners
-        flg8 = My.Settings.verbal_sounds
+        verbalCountdown = My.Settings.verbal_countdown
+        verbalWinners = My.Settings.verbal_winners
+        verbalSounds = My.Settings.verbal_sounds
 
-        Label13.Text = opt2
-        Label14.Text = opt3
-        Label15.Text = opt4
-        Label16.Text = opt5
-        Label17.Text = opt6
-        Label218.Text = "Last Man Standing Draw : " & opt13
+        Label13.Text = firstPrize
+        Label14.Text = secondPrize
+        Label15.Text = thirdPrize
+        Label16.Text = fourthPrize
+        Label17.Text = fifthPrize
+        Label218.Text = "Last Man Standing Draw : " & lmsPrefix
         ' xPrizes stays fixed for the draw while seqDraw counts down from it.
         xPrizes = seqDraw
 
