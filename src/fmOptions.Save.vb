@@ -444,7 +444,7 @@ Partial Public Class fmOptions
                 Dim loadedBack As Image = Image.FromFile(My.Settings.back_image)
                 main.BackgroundImage = New Bitmap(loadedBack)
                 loadedBack.Dispose()
-                If oldBack IsNot Nothing AndAlso oldBack IsNot main.BackgroundImage Then oldBack.Dispose()
+                If oldBack IsNot Nothing Then oldBack.Dispose()
             Else
                 ' A missing or blank path clears the background rather than keeping the previous
                 ' image.

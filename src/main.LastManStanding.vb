@@ -176,11 +176,8 @@ Partial Public Class main
         PictureBox3.Image = bmp
         PictureBox3.Refresh()
 
-        If lastCanvas IsNot Nothing AndAlso lastCanvas IsNot PictureBox3.Image Then
-            lastCanvas.Dispose()
-            lastCanvas = Nothing
-        End If
-        If bmp Is canvas Then lastCanvas = canvas
+        If lastCanvas IsNot Nothing Then lastCanvas.Dispose()
+        lastCanvas = If(bmp Is canvas, canvas, Nothing)
 
         ' Only true on the tick after frame 22. Flag 1 makes SAPI speak asynchronously, so the
         ' timer is not blocked.
