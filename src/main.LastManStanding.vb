@@ -171,13 +171,7 @@ Partial Public Class main
         seqGolfer += 1
 
         gfx.Dispose()
-        If bmp IsNot canvas Then canvas.Dispose()
-
-        PictureBox3.Image = bmp
-        PictureBox3.Refresh()
-
-        If lastCanvas IsNot Nothing Then lastCanvas.Dispose()
-        lastCanvas = If(bmp Is canvas, canvas, Nothing)
+        showFrame(bmp, canvas)
 
         ' Only true on the tick after frame 22. Flag 1 makes SAPI speak asynchronously, so the
         ' timer is not blocked.
@@ -200,6 +194,18 @@ Partial Public Class main
 
         ' One-shot timer. It disables itself once the sponsor picture is shown.
         Timer6.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Shows a golfer frame in PictureBox3 for Timer2 and Timer5. The canvas made for the tick is
+    ''' released at once when a shared frame is shown, and otherwise when the next frame replaces it.
+    ''' </summary>
+    Private Sub showFrame(ByVal frame As Image, ByVal canvas As Image)
+        If frame IsNot canvas Then canvas.Dispose()
+        PictureBox3.Image = frame
+        PictureBox3.Refresh()
+        If lastCanvas IsNot Nothing Then lastCanvas.Dispose()
+        lastCanvas = If(frame Is canvas, canvas, Nothing)
     End Sub
 
 #End Region

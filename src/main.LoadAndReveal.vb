@@ -313,12 +313,8 @@ Partial Public Class main
         ' begins at frame 1 with no countdown.
         seqGolfer += 1
 
-        PictureBox3.Image = newImage
-        PictureBox3.Refresh()
         imagegraphicstemp.Dispose()
-        If newImage IsNot freshImage Then
-            freshImage.Dispose()
-        End If
+        showFrame(newImage, freshImage)
 
         'deal with SAPI
         If (seqGolfer = 1) And (verbalWinners) Then
